@@ -260,7 +260,7 @@ Partial Public Class 安卓投屏
         Return status
     End Function
 
-    Public Sub 启动投屏()
+    Public Sub 启动投屏() Handles Button27.Click
         Try
             ' Shell returns without waiting for scrcpy. The executable path is quoted, and dev
             ' follows "-s" as the target serial.
@@ -366,7 +366,7 @@ dstrdg:
     ''' Loads recording options, ABI, Android version, screen values and the package list for dev,
     ''' then starts Timer2 once every step has succeeded.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal e As Object, ByVal m As System.EventArgs)
+    Private Sub OnFormLoad(ByVal e As Object, ByVal m As System.EventArgs) Handles Button26.Click
         If ComboBox9.SelectedItem Is Nothing Then
             ' The pull writes media_profiles.xml into temp, and the next line reads that file
             ' back, so it must run first.
@@ -475,7 +475,7 @@ sjj:
     ''' is emptied in place, resolved from the current directory, while the other three are deleted
     ''' under StartupPath. File.Delete does nothing when a file is missing.
     ''' </summary>
-    Public Sub StopScreenCast()
+    Public Sub StopScreenCast() Handles Button28.Click
 
         MetroProgressSpinner1.Value = 0
         File.WriteAllText(".\temp\media_profiles.xml", "")
@@ -522,7 +522,7 @@ sjj:
     ''' <summary>
     ''' Key value 27 is Escape, which is sent to the device as the Android back key.
     ''' </summary>
-    Public Sub KM_键弹起(sender As Object, e As KeyEventArgs)
+    Public Sub KM_键弹起(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
         If e.KeyValue = 27 Then
             km.SendKey(DSAPI.键盘.返回) '模拟安卓返回键
@@ -582,5 +582,75 @@ sjj:
         AddHandler km.组合键_Down, AddressOf OnHotkeyPressed
         AddHandler km.组合键_Up, AddressOf OnHotkeyReleased
 
+    End Sub
+
+    ''' <summary>
+    ''' Base position that the KM_ mouse helpers add their offsets to.
+    ''' </summary>
+    Public Button As Integer
+
+    Private Sub 安卓投屏_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        InitializeDeviceState()
+        km = New 键盘鼠标钩子
+        ResetHotkeys()
+        RefreshTimer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Adds each serial that adb lists as a serial, a tab and its state, and ListBox1 does not hold yet.
+    ''' </summary>
+    Private Sub RefreshTimer_Tick(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
+        For Each line As String In Split(同步输出不含异常("devices"), vbCrLf)
+            If line.Contains(vbTab) AndAlso Not IsValidDeviceId(line.Split(vbTab)(0)) Then
+                ListBox1.Items.Add(line.Split(vbTab)(0))
+            End If
+        Next
+    End Sub
+
+    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        HandleOutputLine(ListBox1.Text)
+        SelectDevice(dev)
+    End Sub
+
+    ''' <summary>
+    ''' Reads key in [section] of config.ini beside the program; "" when the file or key is missing.
+    ''' </summary>
+    Public Function IniReadValue(ByVal section As String, ByVal key As String) As String
+        Dim path As String = Application.StartupPath & "\config.ini"
+        Dim current As String = ""
+        If File.Exists(path) Then
+            For Each line As String In File.ReadAllLines(path)
+                If line.StartsWith("[") Then
+                    current = line.Trim("["c, "]"c)
+                ElseIf current = section AndAlso line.StartsWith(key & "=") Then
+                    Return line.Substring(key.Length + 1)
+                End If
+            Next
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Writes key=value into [section] of config.ini, replacing the key's line or adding the line
+    ''' and the section.
+    ''' </summary>
+    Public Sub IniWriteValue(ByVal section As String, ByVal key As String, ByVal value As String)
+        Dim path As String = Application.StartupPath & "\config.ini"
+        Dim lines As New List(Of String)
+        If File.Exists(path) Then lines.AddRange(File.ReadAllLines(path))
+        Dim i As Integer = lines.IndexOf("[" & section & "]") + 1
+        If i = 0 Then
+            lines.Add("[" & section & "]")
+            i = lines.Count
+        End If
+        While i < lines.Count AndAlso Not lines(i).StartsWith("[") AndAlso Not lines(i).StartsWith(key & "=")
+            i += 1
+        End While
+        If i < lines.Count AndAlso lines(i).StartsWith(key & "=") Then
+            lines(i) = key & "=" & value
+        Else
+            lines.Insert(i, key & "=" & value)
+        End If
+        File.WriteAllLines(path, lines)
     End Sub
 End Class

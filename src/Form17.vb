@@ -5,16 +5,16 @@ Public Class Form17
     End Sub
 
     Private Sub Form17_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Acts only when Form1.CheckBox1 is checked; both items are enabled before PerformClick
+        ' Acts only when 安卓投屏.CheckBox1 is checked; both items are enabled before PerformClick
         ' because a disabled item ignores it, and the checks are cleared first so the clicks start
         ' from the unchecked state.
-        If Form1.CheckBox1.Checked = True Then
-            Form1.趴低模式ToolStripMenuItem.Enabled = True
-            Form1.器皿居中ToolStripMenuItem.Enabled = True
-            Form1.CheckBox1.Checked = False
-            Form1.器皿居中ToolStripMenuItem.Checked = False
-            Form1.趴低模式ToolStripMenuItem.PerformClick()
-            Form1.器皿居中ToolStripMenuItem.PerformClick()
+        If 安卓投屏.CheckBox1.Checked = True Then
+            安卓投屏.趴低模式ToolStripMenuItem.Enabled = True
+            安卓投屏.器皿居中ToolStripMenuItem.Enabled = True
+            安卓投屏.CheckBox1.Checked = False
+            安卓投屏.器皿居中ToolStripMenuItem.Checked = False
+            安卓投屏.趴低模式ToolStripMenuItem.PerformClick()
+            安卓投屏.器皿居中ToolStripMenuItem.PerformClick()
         End If
     End Sub
 

@@ -193,3 +193,9 @@ Public Class Form42
     Private Sub Close_Click(ByVal c As Object, ByVal e As EventArgs)
     End Sub
 End Class
+
+''' <summary>
+''' Carries one line of a process's standard output, or of its error output, to Form42's listeners.
+''' </summary>
+Public Delegate Sub DelReadStdOutput(ByVal result As String)
+Public Delegate Sub DelReadErrOutput(ByVal result As String)

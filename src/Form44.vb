@@ -42,7 +42,7 @@ Public Class Form44
         For Each mbfz As String In Directory.GetDirectories(xqmb_lj & "\bin")
             ' Keeps only the last path segment: "C:\app\bin\x86" becomes "x86", which is the text
             ' shown in ComboBox1.
-            mbfz = mbfz.Substring(mbfz.LastIndexOf("\") + 1)
+            mbfz = Path.GetFileName(mbfz)
             ComboBox1.Items.Add(mbfz)
         Next
         Form39.SuanFa()
@@ -285,5 +285,26 @@ Public Class Form44
         End If
     End Sub
     Private Sub Form5_FormClosing(c As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    End Sub
+    ''' <summary>
+    ''' Shows the devices in c, one a line, as tiles.
+    ''' </summary>
+    Private Sub 显示设备(ByVal c As String)
+        若无身份(c)
+    End Sub
+    ''' <summary>
+    ''' Loads the image from the file's bytes, so the file is not held open.
+    ''' </summary>
+    Private Function LJd_BD_IMG(ByVal lj As String) As Image
+        Return Image.FromStream(New MemoryStream(File.ReadAllBytes(lj)))
+    End Function
+    ''' <summary>
+    ''' Draws BB scaled into the 170×300 bitmap BBx and shows it in the preview box.
+    ''' </summary>
+    Private Sub Gxa170X300(ByVal BB As Bitmap, ByVal BBx As Bitmap, ByVal box As PictureBox)
+        Using g As Graphics = Graphics.FromImage(BBx)
+            g.DrawImage(BB, 0, 0, BBx.Width, BBx.Height)
+        End Using
+        box.Image = BBx
     End Sub
 End Class

@@ -1,12 +1,12 @@
 ''' <summary>
-''' Loads and saves the tanchuang/guanbi INI value through Form1. Load sets the checkbox from it,
+''' Loads and saves the tanchuang/guanbi INI value through 安卓投屏. Load sets the checkbox from it,
 ''' and each click writes the new state back.
 ''' </summary>
 Public Class Form46
 
     Private Sub Form46_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any other stored value, including a missing key, leaves the box unchecked.
-        If Form1.IniReadValue("tanchuang", "guanbi") = "true" Then
+        If 安卓投屏.IniReadValue("tanchuang", "guanbi") = "true" Then
             MetroCheckBox1.Checked = True
         Else
             MetroCheckBox1.Checked = False
@@ -18,9 +18,9 @@ Public Class Form46
 
     Private Sub MetroCheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         If MetroCheckBox1.Checked = True Then
-            Form1.IniWriteValue("tanchuang", "guanbi", "true")
+            安卓投屏.IniWriteValue("tanchuang", "guanbi", "true")
         Else
-            Form1.IniWriteValue("tanchuang", "guanbi", "false")
+            安卓投屏.IniWriteValue("tanchuang", "guanbi", "false")
         End If
 
 

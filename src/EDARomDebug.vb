@@ -1,0 +1,3 @@
+Public Class EDARomDebug
+    Public Shared BfBNwUJwrd As Boolean
+End Class
