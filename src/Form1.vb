@@ -597,7 +597,8 @@ sjj:
     End Sub
 
     ''' <summary>
-    ''' Adds each serial that adb lists as a serial, a tab and its state, and ListBox1 does not hold yet.
+    ''' Adds to ListBox1 each serial that "adb devices" lists on a line of its own, before a tab and
+    ''' the device's state, where IsValidDeviceId finds no item yet.
     ''' </summary>
     Private Sub RefreshTimer_Tick(sender As Object, e As EventArgs) Handles RefreshTimer.Tick
         For Each line As String In Split(同步输出不含异常("devices"), vbCrLf)

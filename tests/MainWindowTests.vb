@@ -199,6 +199,23 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub MouseHelpersPressAndReleaseAtOnePoint()
+        Dim output As New StringWriter
+        Dim standard As TextWriter = Console.Out
+        Console.SetOut(output)
+        Try
+            Run(Sub()
+                    Main.Button = 100
+                    Main.KM_鼠标左键按下()
+                    Main.KM_鼠标右键弹起()
+                End Sub)
+            Assert.Equal("SendMouseClick Left Press 105 104 165" & Environment.NewLine & "SendMouseClick Right Release 105 104 165" & Environment.NewLine, output.ToString())
+        Finally
+            Console.SetOut(standard)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ItemChecksNeedASecondMatchAndRepeatsAnyLaterDuplicate()
         Run(Sub()
                 Main.ComboBox5.Items.Clear()
