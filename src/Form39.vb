@@ -4,7 +4,7 @@
 ''' reads the device list that Textbox4 returns.
 ''' </summary>
 Public Class Form39
-    Public BB As Integer = 0
+    Public BB As Integer
     Public 别名 As String = ""
     Private 设备列表 As String = ""
 

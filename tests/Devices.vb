@@ -5,7 +5,7 @@ Public Module Devices
     Public ReadOnly Folder As String = Path.Combine(Application.StartupPath, "adb", "devices")
 
     ''' <summary>Copies the sample device under serial and writes the given shell answers into it.</summary>
-    Public Function Make(serial As String, ParamArray answers As String()) As String
+    Public Sub Make(serial As String, ParamArray answers As String())
         Dim device As String = Path.Combine(Folder, serial)
         For Each file As String In Directory.GetFiles(Path.Combine(Folder, "R58N91ABCDE"), "*", SearchOption.AllDirectories)
             Dim target As String = device & file.Substring(Path.Combine(Folder, "R58N91ABCDE").Length)
@@ -15,18 +15,9 @@ Public Module Devices
         For i = 0 To answers.Length - 1 Step 2
             IO.File.WriteAllText(Path.Combine(device, "shell", answers(i) & ".txt"), answers(i + 1))
         Next
-        Return device
-    End Function
+    End Sub
 
     Public Sub Remove(serial As String)
         Directory.Delete(Path.Combine(Folder, serial), True)
     End Sub
-
-    ''' <summary>Runs a program to its end and returns its standard output.</summary>
-    Public Function RunProgram(program As String, arguments As String) As String
-        Dim p As Process = Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim output As String = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Return output
-    End Function
 End Module

@@ -1,6 +1,10 @@
 Public Class MainWindowTests
     Private ReadOnly temp As String = Path.Combine(Application.StartupPath, "temp")
 
+    Private Shared Sub RunProgram(program As String, arguments As String)
+        Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False}).WaitForExit()
+    End Sub
+
     <Fact>
     Public Sub LoadSetsTheDefaultsAndTheHook()
         Run(Sub()

@@ -14,7 +14,7 @@ Public Module UI
             If window Is Nothing Then
                 Dim thread As New Thread(
                     Sub()
-                        window = Global.安卓投屏.My.Forms.安卓投屏
+                        window = Main
                         AddHandler window.Shown, Sub() shown.Set()
                         Application.Run(window)
                     End Sub)

@@ -19,7 +19,7 @@ Namespace Forms
         Inherits Form
         Public Property Style As MetroColorStyle
         Public Property ShadowType As MetroFormShadowType
-        Public Property Resizable As Boolean = True
+        Public Property Resizable As Boolean
         Public Property TextBoxMaxLength As Integer
     End Class
 End Namespace
@@ -59,7 +59,7 @@ Namespace Controls
 
     ''' <summary>
     ''' A tile that holds other controls and shows its Text and, when UseTileImage is set, its
-    ''' TileImage at TileImageAlign.
+    ''' TileImage in its middle.
     ''' </summary>
     Public Class MetroTile
         Inherits Panel
