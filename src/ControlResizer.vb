@@ -99,8 +99,12 @@ Public Class ControlResizer
         AddControlInfo(e.Control)
     End Sub
     Private Sub Control_ControlRemoved(c As Object, e As ControlEventArgs)
-        ' Only the removed control's own entry is dropped, not the entries of its nested children.
+        ' The removed control's entry is dropped with those of its nested children, so adding it
+        ' back registers them all again.
         controls.Remove(e.Control.GetHashCode())
+        For Each child As Control In e.Control.Controls
+            Control_ControlRemoved(c, New ControlEventArgs(child))
+        Next
     End Sub
     Private Sub Form_ResizeEnd(c As Object, e As EventArgs)
         For Each child As Control In form.Controls
@@ -131,8 +135,8 @@ Public Class ControlResizer
     Private Sub ResizeControl(c As Control)
         ' A control with no entry is skipped along with all its children. Example: form.Width 1200
         ' against originalClientSize.Width 600 gives ScaleX 2, so a stored Left of 10 becomes 20
-        ' and a Width of 80 becomes 160; Top is scaled by ScaleY, while Height and font size are
-        ' left unchanged.
+        ' and a Width of 80 becomes 160; Top and Height are scaled by ScaleY, while the font size
+        ' is left unchanged.
         If controls.ContainsKey(c.GetHashCode()) Then
             Dim oInfo As ControlInfo = controls(c.GetHashCode())
             oInfo.ScaleX = CSng(form.Width) / form.originalClientSize.Width
@@ -140,6 +144,7 @@ Public Class ControlResizer
             c.Left = CInt(oInfo.Left * oInfo.ScaleX)
             c.Top = CInt(oInfo.Top * oInfo.ScaleY)
             c.Width = CInt(oInfo.Width * oInfo.ScaleX)
+            c.Height = CInt(oInfo.Height * oInfo.ScaleY)
             ' Recursion stops at Metro buttons, text boxes, check boxes and labels, so their inner
             ' controls keep their own layout.
             If (Not (TypeOf c Is MetroFramework.Controls.MetroButton _

@@ -44,6 +44,7 @@ Public Class ControlResizer37
         ' handler, while existing ones reach it through the Form_Resize call below.
         AddHandler form.ControlAdded, AddressOf Me.Form_ControlAdded
         AddHandler form.ControlRemoved, AddressOf Me.Form_ControlRemoved
+        AddHandler form.Resize, AddressOf Me.Form_Resize
         ' Form is already resized before adding handler, so we need to resize it now.
         Form_Resize(form, New EventArgs())
     End Sub

@@ -177,10 +177,10 @@ Partial Public Class 安卓投屏
             Else
                 p.Close()
                 p.Dispose()
-                ' For "devices" listings, Mid cuts the text from 1-based position 16 before the
-                ' result is trimmed.
+                ' For "devices" listings, Mid cuts the text from just after the header's words
+                ' before the result is trimmed.
                 If outputStr.IndexOf("List of devices attached") > -1 Then
-                    outputStr = Mid(outputStr, 16, outputStr.Length - outputStr.IndexOf("List of devices attached"))
+                    outputStr = Mid(outputStr, outputStr.IndexOf("List of devices attached") + 25, outputStr.Length - outputStr.IndexOf("List of devices attached"))
                 End If
                 Return outputStr.Trim
             End If
@@ -191,7 +191,7 @@ Partial Public Class 安卓投屏
 
     ''' <summary>
     ''' Same pattern as the stdout variant, but only standard error is read and returned. Standard
-    ''' output is redirected yet never read.
+    ''' output is read in the background and thrown away, so adb never waits on a full pipe.
     ''' </summary>
     Public Function 同步输出包含异常(strInput As String) As String
         Dim p As New Process()
@@ -206,6 +206,7 @@ Partial Public Class 安卓投屏
             .Arguments = strInput
         End With
         If p.Start() Then
+            p.BeginOutputReadLine()
             Dim errorStr As String = p.StandardError.ReadToEnd()
 
 
@@ -370,7 +371,7 @@ dstrdg:
         If ComboBox9.SelectedItem Is Nothing Then
             ' The pull writes media_profiles.xml into temp, and the next line reads that file
             ' back, so it must run first.
-            adbcmd("-s " & dev & " pull /system/etc/media_profiles.xml " & Application.StartupPath & "/temp/media_profiles.xml")
+            adbcmd("-s " & dev & " pull /system/etc/media_profiles.xml """ & Application.StartupPath & "/temp/media_profiles.xml""")
             Dim s() As String = {FileIO.FileSystem.ReadAllText(Application.StartupPath & "\temp\media_profiles.xml")}
             ' Cuts the file text from just before the first "record:" up to the next ".", then
             ' drops its first seven characters.
@@ -385,13 +386,13 @@ dstrdg:
         ' Chr(13) is stripped so the value can match a list entry exactly.
         ComboBox4.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.product.cpu.abi").Replace(Chr(13), "")
         ComboBox10.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.build.version.release").Replace(Chr(13), "")
+
+        ' From here on, any error skips the rest of the loading, and Timer2 is left stopped.
+        On Error GoTo sjj
         ' Label14 holds the length of the text after ":" in the wm size output, minus 2, and the
         ' next line uses it as the index passed to Remove.
         Label14.Text = Len(同步输出不含异常("-s " & dev & " shell wm size").Split(":")(1)) - 2
         ComboBox9.Text = 同步输出不含异常("-s " & dev & " shell wm density").Split(":")(1).Remove(Me.Label14.Text, 1).Replace(Chr(13), "")
-
-        ' From here on, any error skips the rest of the loading, and Timer2 is left stopped.
-        On Error GoTo sjj
         ComboBox5.Items.Clear()
         Dim line() As String
         line = Split(同步输出不含异常("-s " & dev & " shell pm list package"), vbCrLf)
@@ -431,9 +432,10 @@ sjj:
         cmd.Start()
 
         cmd.StandardInput.WriteLine("""" & Application.StartupPath & "\tools" & "\aapt.exe""" & " " & 参数)
-        ' Sending "exit" lets cmd end, so both ReadToEnd calls can return.
+        ' Sending "exit" lets cmd end, so ReadToEnd can return; standard error is read in the
+        ' background, so neither pipe fills up.
         cmd.StandardInput.WriteLine("exit")
-        cmd.StandardError.ReadToEnd()
+        cmd.BeginErrorReadLine()
         Dim info As String = cmd.StandardOutput.ReadToEnd()
         On Error GoTo 退出
         ' When the output has no single quote, index 1 does not exist, so the jump to 退出 leaves
@@ -467,18 +469,19 @@ sjj:
         cmd.Start()
 
         cmd.StandardInput.WriteLine("del """ & Application.StartupPath & folder & "\*"" /q  /s /f")
+        cmd.StandardInput.WriteLine("exit")
 
     End Sub
 
     ''' <summary>
-    ''' Resets the progress spinner and clears the temp files the reads produce. media_profiles.xml
-    ''' is emptied in place, resolved from the current directory, while the other three are deleted
-    ''' under StartupPath. File.Delete does nothing when a file is missing.
+    ''' Resets the progress spinner and clears the temp files the reads produce under StartupPath.
+    ''' media_profiles.xml is emptied in place, while the other three are deleted. File.Delete does
+    ''' nothing when a file is missing.
     ''' </summary>
     Public Sub StopScreenCast() Handles Button28.Click
 
         MetroProgressSpinner1.Value = 0
-        File.WriteAllText(".\temp\media_profiles.xml", "")
+        File.WriteAllText(Application.StartupPath & "\temp\media_profiles.xml", "")
         File.Delete(Application.StartupPath & "\temp\devices.xml")
         File.Delete(Application.StartupPath & "\temp\build.prop")
         File.Delete(Application.StartupPath & "\temp\local.prop")

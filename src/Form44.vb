@@ -29,7 +29,7 @@ Public Class Form44
         FZ = False
         jjts = 0
         zjdk = False
-        pddz = xqmb_lj & "\img.png"
+        pddz = xqmb_lj & "\bin\img.png"
         jz = ""
         fmjz34 = False
         yjmc = ""
@@ -57,9 +57,11 @@ Public Class Form44
         Return True
     End Function
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
-        Dim fmjzs = jz
+        ' yjmc holds the list shown last, "" until the first tick shows jz.
+        Dim fmjzs = yjmc
         Dim jzs As String = jz
         If fmjzs <> jzs Then
+            yjmc = jzs
             显示设备(jzs)
         End If
         ' jjts restarts at zero on every tick. While zjdk stays True the loop sleeps 500 ms at
@@ -89,9 +91,9 @@ Public Class Form44
             End If
         Next
         For Each i As String In sbmb
-            ' This is a substring search in the raw kbu text, so a tile survives when its name
-            ' occurs anywhere in the list.
-            If kbu.IndexOf(NormalizeName(i)) = -1 Then
+            ' This is a substring search in the normalized kbu text, so a tile survives when its
+            ' name occurs anywhere in the list.
+            If NormalizeName(kbu).IndexOf(i) = -1 Then
                 '取消之前判断先拿到要删掉的控件，然后再删除，遍历时，集合会动态修改，会出异常
                 Dim mv As Control = Nothing
                 For Each kc As Control In FlowLayoutPanel1.Controls
@@ -100,21 +102,21 @@ Public Class Form44
                     End If
                 Next
                 ' When Form39.BB is 0 the stale tile is removed. When it is 1 the tile is only
-                ' hidden, and only if its name contains Form39.别名 followed by "-".
+                ' hidden, and only if its title contains Form39.别名 followed by "-".
                 If Form39.BB = 0 Then
                     If mv IsNot Nothing Then
                         FlowLayoutPanel1.Controls.Remove(mv)
                     End If
                 ElseIf Form39.BB = 1 Then
                     If mv IsNot Nothing Then
-                        If mv.Name.IndexOf(Form39.别名 & "-") <> -1 Then
+                        If mv.Text.IndexOf(Form39.别名 & "-") <> -1 Then
                             mv.Visible = False
                         End If
                     End If
                 End If
             End If
         Next
-        For Each js As String In kbu.Split(vbCrLf)
+        For Each js As String In kbu.Split({vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
             Dim js2 As String = NormalizeName(js)
             ' sbmb is the name snapshot taken before the removals. A line whose normalized name
             ' has no tile gets a new one, and otherwise, with BB = 1, a matching hidden tile is
@@ -226,6 +228,8 @@ Public Class Form44
     ''' the end runs.
     ''' </summary>
     Private Sub Tile_MouseClick(c As Object, e As MouseEventArgs)
+        ' A double-click on a preview box acts for the tile that holds it.
+        If TypeOf c Is PictureBox Then c = c.Parent
         If e IsNot Nothing AndAlso e.Button <> Windows.Forms.MouseButtons.Left Then '鼠标左键
             Dim sj As Integer = 15 '等待时间，每个控件之间的间隔时间，值越大，CPU消耗越小，但是加载速度太慢
             Dim sj2 As Integer = 50 '等待时间，每个控件之间的间隔时间，值越大，CPU消耗越小，但是加载速度太慢

@@ -5,6 +5,20 @@ Public Class MainWindowTests
         Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False}).WaitForExit()
     End Sub
 
+    ''' <summary>
+    ''' Runs steps on the window's thread and waits up to twenty seconds for them. When they hang on
+    ''' a child process, the processes whose command lines hold child are ended, which frees the
+    ''' window's thread, and False is returned.
+    ''' </summary>
+    Private Shared Function Finishes(steps As Action, child As String) As Boolean
+        Dim window As Form = Run(Function() CType(Main, Form))
+        Dim result As IAsyncResult = window.BeginInvoke(steps)
+        Dim finished As Boolean = result.AsyncWaitHandle.WaitOne(20000)
+        If Not finished Then RunProgram("pkill", "-f """ & child & """")
+        window.EndInvoke(result)
+        Return finished
+    End Function
+
     <Fact>
     Public Sub LoadSetsTheDefaultsAndTheHook()
         Run(Sub()
@@ -20,6 +34,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub TheListGainsEachNewSerialButNoPrefixOfAListedOne()
         Assert.True(WaitFor(Function() Main.ListBox1.Items.Contains("R58N91ABCDE")))
+        Run(Sub() Assert.Equal("R58N91ABCDE" & vbTab & "device", Main.同步输出不含异常("devices")))
         Make("R58N91")
         Make("ZX1")
         Try
@@ -100,6 +115,18 @@ Public Class MainWindowTests
         Finally
             Remove("PKGS")
         End Try
+        Make("THIN", "wm density", "Physical density: 420")
+        Try
+            Dim window As Form = Run(Function() CType(Main, Form))
+            window.BeginInvoke(Sub()
+                                   安卓投屏.安卓投屏.dev = "THIN"
+                                   Main.Button26.PerformClick()
+                               End Sub)
+            Assert.True(WaitFor(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Text = "错误")))
+            Run(Sub() Application.OpenForms.Cast(Of Form).First(Function(f) f.Text = "错误").Close())
+        Finally
+            Remove("THIN")
+        End Try
     End Sub
 
     <Fact>
@@ -139,25 +166,40 @@ Public Class MainWindowTests
         Run(Sub()
                 Assert.Equal("error: device 'NOPE' not found", Main.同步输出包含异常("-s NOPE shell getprop ro.build.date"))
                 Assert.Equal("", Main.同步输出不含异常("-s NOPE shell getprop ro.build.date"))
-                Main.adbcmd("-s NOPE pull /system/etc/media_profiles.xml " & pulled)
+                Main.adbcmd("-s NOPE pull /system/etc/media_profiles.xml """ & pulled & """")
                 Assert.False(IO.File.Exists(pulled))
-                Main.adbcmd("-s R58N91ABCDE pull /system/etc/media_profiles.xml " & pulled)
+                Main.adbcmd("-s R58N91ABCDE pull /system/etc/media_profiles.xml """ & pulled & """")
                 Assert.Contains("record:1080p", IO.File.ReadAllText(pulled))
             End Sub)
         IO.File.Delete(pulled)
+        Make("LONG", "pm list package", String.Concat(Enumerable.Repeat("package:com.example.long" & vbLf, 4000)))
+        Try
+            Assert.True(Finishes(Sub() Assert.Equal("", Main.同步输出包含异常("-s LONG shell pm list package")), "adb.exe -s LONG"))
+        Finally
+            Remove("LONG")
+        End Try
     End Sub
 
     <Fact>
     Public Sub AaptPutsThePackageNameIntoLabel45()
         Dim work As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "apk" & Guid.NewGuid().ToString("N"))).FullName
-        IO.File.WriteAllText(Path.Combine(work, "AndroidManifest.xml"), "<manifest package=""com.example.demo"" />")
-        RunProgram("aapt", "package -f -M " & Path.Combine(work, "AndroidManifest.xml") & " -F " & Path.Combine(work, "demo.apk"))
+        Dim name As String = "com.example." & New String("a"c, 70000)
+        For Each apk As String In {"com.example.demo", name}
+            IO.File.WriteAllText(Path.Combine(work, "AndroidManifest.xml"), "<manifest package=""" & apk & """ />")
+            RunProgram("aapt", "package -f -M " & Path.Combine(work, "AndroidManifest.xml") & " -F " & Path.Combine(work, apk.Length & ".apk"))
+        Next
         Try
             Run(Sub()
-                    Main.ExecuteAdbArguments("dump badging " & Path.Combine(work, "demo.apk"))
+                    Main.ExecuteAdbArguments("dump badging " & Path.Combine(work, "16.apk"))
                     Assert.Equal("com.example.demo", Main.Label45.Text)
                     Main.ExecuteAdbArguments("version")
                     Assert.Equal("com.example.demo", Main.Label45.Text)
+                End Sub)
+            ' A badging dump longer than a pipe holds.
+            Assert.True(Finishes(Sub() Main.ExecuteAdbArguments("dump badging " & Path.Combine(work, name.Length & ".apk")), "aapt dump badging"))
+            Run(Sub()
+                    Assert.Equal(name, Main.Label45.Text)
+                    Main.Label45.Text = ""
                 End Sub)
         Finally
             Directory.Delete(work, True)

@@ -118,20 +118,31 @@ Public Class OtherWindowTests
     End Sub
 
     <Fact>
-    Public Sub Form44ListsTheBinFoldersAndReadsTheDevices()
+    Public Sub Form44ListsTheBinFoldersAndShowsATilePerDevice()
         Dim folder As String = Path.Combine(Application.StartupPath, "bin", "模板A")
         Directory.CreateDirectory(folder)
+        Make("ZQ1")
         Try
             Run(Sub()
                     Forms.Form44.Show()
                     Assert.Equal({"模板A"}, Forms.Form44.ComboBox1.Items.Cast(Of String)())
-                    Assert.Contains("R58N91ABCDE", Forms.Form39.Textbox4())
                     Assert.True(Forms.Form44.Timer1.Enabled)
                     Assert.Equal(1000, Forms.Form44.Timer1.Interval)
+                End Sub)
+            Assert.True(WaitFor(Function() Forms.Form44.FlowLayoutPanel1.Controls.Count > 0))
+            Run(Sub()
+                    Dim tiles As Control() = Forms.Form44.FlowLayoutPanel1.Controls.Cast(Of Control)().ToArray()
+                    Assert.Equal({"R58N91ABCDE" & vbTab & "device", "ZQ1" & vbTab & "device"}, tiles.Select(Function(t) t.Text))
+                    Dim leftClick As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+                    Raise(tiles(0), "OnMouseClick", leftClick)
+                    Raise(tiles(0), "OnDoubleClick", leftClick)
+                    Assert.True(tiles(0).Controls(0).Visible)
+                    Raise(tiles(0).Controls(0), "OnDoubleClick", leftClick)
                     Forms.Form44.Close()
                 End Sub)
         Finally
             Directory.Delete(folder)
+            Remove("ZQ1")
         End Try
     End Sub
 
@@ -175,7 +186,7 @@ Public Class OtherWindowTests
     End Sub
 
     <Fact>
-    Public Sub ControlResizerScalesForm16sControlsButNotTheirHeight()
+    Public Sub ControlResizerScalesForm16sControlsAndTakesBackARemovedContainer()
         Run(Sub()
                 Dim window As Form16 = Forms.Form16
                 window.Show()
@@ -185,7 +196,12 @@ Public Class OtherWindowTests
                 Assert.Equal(CInt(before.Left * CSng(window.Width) / window.originalClientSize.Width), label.Left)
                 Assert.Equal(CInt(before.Top * CSng(window.Height) / window.originalClientSize.Height), label.Top)
                 Assert.Equal(CInt(before.Width * CSng(window.Width) / window.originalClientSize.Width), label.Width)
-                Assert.Equal(before.Height, label.Height)
+                Assert.Equal(CInt(before.Height * CSng(window.Height) / window.originalClientSize.Height), label.Height)
+                Dim container As New Panel
+                container.Controls.Add(New Label)
+                window.Button1.Controls.Add(container)
+                window.Button1.Controls.Remove(container)
+                window.Button1.Controls.Add(container)
                 window.Close()
             End Sub)
     End Sub
