@@ -611,7 +611,12 @@ sjj:
         Next
     End Sub
 
+    ''' <summary>
+    ''' Acts when another device is chosen. Adding a serial to the sorted list clears the selection
+    ''' and then selects the chosen device again, which reads nothing.
+    ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        If ListBox1.SelectedIndex = -1 OrElse ListBox1.Text = dev Then Exit Sub
         HandleOutputLine(ListBox1.Text)
         SelectDevice(dev)
     End Sub

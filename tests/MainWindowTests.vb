@@ -60,6 +60,7 @@ Public Class MainWindowTests
                     Assert.Equal(" 720x1280", Main.Label68.Text)
                 End Sub)
         Finally
+            Run(Sub() Main.ListBox1.ClearSelected())
             Remove("ZY1")
             Remove("ZY10")
         End Try

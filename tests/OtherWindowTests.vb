@@ -152,6 +152,9 @@ Public Class OtherWindowTests
                 Forms.Form44.Show()
                 Forms.Form45._mainForm = Forms.Form44
                 Forms.Form45.Show()
+            End Sub)
+        Assert.True(WaitFor(Function() Forms.Form45.ContainsFocus))
+        Run(Sub()
                 Forms.Form45.TextBox1.Text = "08:30"
                 Forms.Form45.Button19.PerformClick()
             End Sub)
