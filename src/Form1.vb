@@ -612,8 +612,8 @@ sjj:
     End Sub
 
     ''' <summary>
-    ''' Acts when another device is chosen. Adding a serial to the sorted list clears the selection
-    ''' and then selects the chosen device again, which reads nothing.
+    ''' Reads the device when another one is chosen. Adding a serial to the sorted list clears the
+    ''' selection and then selects the chosen device again; neither reads a device.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         If ListBox1.SelectedIndex = -1 OrElse ListBox1.Text = dev Then Exit Sub
