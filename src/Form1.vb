@@ -5,7 +5,7 @@ Partial Public Class 安卓投屏
     Inherits MetroFramework.Forms.MetroForm
 
     ''' <summary>
-    ''' Serial of the device currently selected in ListBox1. HandleOutputLine writes it, and the adb
+    ''' Serial of the device currently selected in ListBox1. SelectListedDevice writes it, and the adb
     ''' "-s" arguments, the scrcpy launch and the mouse and key helpers read it; it is shared by
     ''' every instance of the form.
     ''' </summary>
@@ -248,17 +248,11 @@ Partial Public Class 安卓投屏
 
     End Sub
     ''' <summary>
-    ''' ListBox.FindString matches an item that starts with e, ignoring case, so a prefix of a
+    ''' ListBox.FindString matches an item that starts with serial, ignoring case, so a prefix of a
     ''' listed serial also counts as valid.
     ''' </summary>
-    Private Function IsValidDeviceId(ByVal e As String) As Boolean
-        Dim status As Boolean
-        status = False
-
-        If ListBox1.FindString(e) <> ListBox.NoMatches Then
-            status = True
-        End If
-        Return status
+    Private Function IsValidDeviceId(ByVal serial As String) As Boolean
+        Return ListBox1.FindString(serial) <> ListBox.NoMatches
     End Function
 
     Public Sub 启动投屏() Handles Button27.Click
@@ -277,13 +271,12 @@ Partial Public Class 安卓投屏
     End Sub
 
     ''' <summary>
-    ''' Walks every item and selects those that contain e, so when several match, the last one
+    ''' Walks every item and selects those that contain serial, so when several match, the last one
     ''' becomes the selection and dev.
     ''' </summary>
-    Private Sub HandleOutputLine(ByVal e As String)
+    Private Sub SelectListedDevice(ByVal serial As String)
         For i = 0 To ListBox1.Items.Count - 1
-            If False = (ListBox1.Items(i).ToString.IndexOf(e) >= 0) Then
-            Else
+            If ListBox1.Items(i).ToString.IndexOf(serial) >= 0 Then
                 ListBox1.SelectedItem = ListBox1.Items(i).ToString
                 dev = ListBox1.SelectedItem
                 ContextMenuStrip1.Hide()
@@ -308,8 +301,8 @@ Partial Public Class 安卓投屏
         cmd.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
         cmd.StartInfo.RedirectStandardError = True
         cmd.StartInfo.StandardErrorEncoding = System.Text.Encoding.UTF8
-        AddHandler cmd.ErrorDataReceived, New DataReceivedEventHandler(AddressOf OnAdbOutputReceived)
-        AddHandler cmd.OutputDataReceived, New DataReceivedEventHandler(AddressOf OnAdbErrorReceived)
+        AddHandler cmd.ErrorDataReceived, New DataReceivedEventHandler(AddressOf OnAdbErrorReceived)
+        AddHandler cmd.OutputDataReceived, New DataReceivedEventHandler(AddressOf OnAdbOutputReceived)
         cmd.EnableRaisingEvents = True
         cmd.Start()
         cmd.BeginErrorReadLine()
@@ -320,10 +313,10 @@ Partial Public Class 安卓投屏
         cmd.Dispose()
 
     End Sub
-    Private Sub OnAdbOutputReceived(ByVal e As Object, ByVal m As DataReceivedEventArgs)
+    Private Sub OnAdbOutputReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
 
     End Sub
-    Private Sub OnAdbErrorReceived(ByVal e As Object, ByVal m As DataReceivedEventArgs)
+    Private Sub OnAdbErrorReceived(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
 
     End Sub
 
@@ -352,11 +345,11 @@ Partial Public Class 安卓投屏
 
         ' If either split below has too few parts, control jumps to the temperature line and
         ' Label54 is left unchanged.
-        On Error GoTo dstrdg
+        On Error GoTo 读取温度
         Label68.Text = Split(同步输出不含异常("-s " & dev & " shell wm size"), ":")(1)
         ' Index 2 takes the text after the second "init=" in the display dump.
-        Label54.Text = Split(同步输出不含异常("-s " & dev & " shell dumpsys window displays"), "init=")(1 + 1)
-dstrdg:
+        Label54.Text = Split(同步输出不含异常("-s " & dev & " shell dumpsys window displays"), "init=")(2)
+读取温度:
         ' The thermal zone reports thousandths of a degree, so for example "42500" becomes
         ' "42.50°C".
         Label59.Text = FormatNumber(同步输出不含异常("-s " & dev & " shell cat /sys/class/thermal/thermal_zone0/temp") / 1000, 2) & "°C"
@@ -367,7 +360,7 @@ dstrdg:
     ''' Loads recording options, ABI, Android version, screen values and the package list for dev,
     ''' then starts Timer2 once every step has succeeded.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal e As Object, ByVal m As System.EventArgs) Handles Button26.Click
+    Private Sub LoadDeviceSettings(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button26.Click
         If ComboBox9.SelectedItem Is Nothing Then
             ' The pull writes media_profiles.xml into temp, and the next line reads that file
             ' back, so it must run first.
@@ -383,22 +376,22 @@ dstrdg:
 
 
 
-        ' Chr(13) is stripped so the value can match a list entry exactly.
-        ComboBox4.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.product.cpu.abi").Replace(Chr(13), "")
-        ComboBox10.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.build.version.release").Replace(Chr(13), "")
+        ' vbCr is stripped so the value can match a list entry exactly.
+        ComboBox4.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.product.cpu.abi").Replace(vbCr, "")
+        ComboBox10.SelectedItem = 同步输出不含异常("-s " & dev & " shell getprop ro.build.version.release").Replace(vbCr, "")
 
         ' From here on, any error skips the rest of the loading, and Timer2 is left stopped.
-        On Error GoTo sjj
+        On Error GoTo 读取失败
         ' Label14 holds the length of the text after ":" in the wm size output, minus 2, and the
         ' next line uses it as the index passed to Remove.
         Label14.Text = Len(同步输出不含异常("-s " & dev & " shell wm size").Split(":")(1)) - 2
-        ComboBox9.Text = 同步输出不含异常("-s " & dev & " shell wm density").Split(":")(1).Remove(Me.Label14.Text, 1).Replace(Chr(13), "")
+        ComboBox9.Text = 同步输出不含异常("-s " & dev & " shell wm density").Split(":")(1).Remove(Me.Label14.Text, 1).Replace(vbCr, "")
         ComboBox5.Items.Clear()
         Dim line() As String
         line = Split(同步输出不含异常("-s " & dev & " shell pm list package"), vbCrLf)
         For Each s0 As String In line
             ' Each line of "pm list package" output has the form "package:<name>". The part after
-            ' ":" is added once, and a line with no ":" jumps to sjj.
+            ' ":" is added once, and a line with no ":" jumps to 读取失败.
             If Not ComboBox5.Items.Contains(s0.Split(":")(1)) Then
                 ComboBox5.Items.Add(s0.Split(":")(1))
             End If
@@ -408,7 +401,7 @@ dstrdg:
         Timer2.Interval = 1000
         Timer2.Start()
         Exit Sub
-sjj:
+读取失败:
         MessageBox.Show("点击读取信息按钮尝试修复", "错误")
 
     End Sub
@@ -445,14 +438,14 @@ sjj:
         cmd.WaitForExit()
         cmd.Close()
     End Sub
-    Private Sub OnProcessOutput(ByVal e As Object, ByVal m As DataReceivedEventArgs)
+    Private Sub OnProcessOutput(ByVal sender As Object, ByVal e As DataReceivedEventArgs)
 
     End Sub
 
     ''' <summary>
     ''' Deletes every file under StartupPath+folder, including subfolders, quietly and with
     ''' read-only files forced. folder is appended without a separator, so callers pass a leading
-    ''' backslash, as 提示 does.
+    ''' backslash, as ClearTempFolder does.
     ''' </summary>
     Public Sub DeleteFolder(ByVal folder As String)
         Dim cmd As Process
@@ -488,7 +481,7 @@ sjj:
 
 
     End Sub
-    Private Sub 提示()
+    Private Sub ClearTempFolder()
         DeleteFolder("\temp")
     End Sub
 
@@ -523,11 +516,11 @@ sjj:
 
     End Sub
     ''' <summary>
-    ''' Key value 27 is Escape, which is sent to the device as the Android back key.
+    ''' Escape is sent to the device as the Android back key.
     ''' </summary>
     Public Sub KM_键弹起(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
 
-        If e.KeyValue = 27 Then
+        If e.KeyCode = Keys.Escape Then
             km.SendKey(DSAPI.键盘.返回) '模拟安卓返回键
         End If
     End Sub
@@ -535,17 +528,17 @@ sjj:
     ''' Alt+F9 toggles CheckBox16, Alt+F10 moves focus to Label61, and Alt+F11 starts Timer7 if it
     ''' is stopped or stops it if it is running.
     ''' </summary>
-    Private Sub OnHotkeyPressed(ByVal e As 键盘鼠标钩子, ByVal m As DSAPI.键盘鼠标钩子.组合键)
-        If m.Alt AndAlso m.Key = Keys.F9 Then
+    Private Sub OnHotkeyPressed(ByVal sender As 键盘鼠标钩子, ByVal e As DSAPI.键盘鼠标钩子.组合键)
+        If e.Alt AndAlso e.Key = Keys.F9 Then
 
             CheckBox16.Checked = Not CheckBox16.Checked
         End If
 
-        If m.Alt AndAlso m.Key = Keys.F10 Then
+        If e.Alt AndAlso e.Key = Keys.F10 Then
             Label61.Focus()
 
         End If
-        If m.Alt AndAlso m.Key = Keys.F11 Then
+        If e.Alt AndAlso e.Key = Keys.F11 Then
             If Timer7.Enabled = True Then
                 Timer7.Stop()
 
@@ -557,17 +550,17 @@ sjj:
     ''' <summary>
     ''' Applies the same three Alt combinations as OnHotkeyPressed, but for the release event.
     ''' </summary>
-    Private Sub OnHotkeyReleased(ByVal e As 键盘鼠标钩子, ByVal m As DSAPI.键盘鼠标钩子.组合键)
-        If m.Alt AndAlso m.Key = Keys.F9 Then
+    Private Sub OnHotkeyReleased(ByVal sender As 键盘鼠标钩子, ByVal e As DSAPI.键盘鼠标钩子.组合键)
+        If e.Alt AndAlso e.Key = Keys.F9 Then
 
             CheckBox16.Checked = Not CheckBox16.Checked
         End If
 
-        If m.Alt AndAlso m.Key = Keys.F10 Then
+        If e.Alt AndAlso e.Key = Keys.F10 Then
             Label61.Focus()
 
         End If
-        If m.Alt AndAlso m.Key = Keys.F11 Then
+        If e.Alt AndAlso e.Key = Keys.F11 Then
             If Timer7.Enabled = True Then
                 Timer7.Stop()
 
@@ -617,7 +610,7 @@ sjj:
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
         If ListBox1.SelectedIndex = -1 OrElse ListBox1.Text = dev Then Exit Sub
-        HandleOutputLine(ListBox1.Text)
+        SelectListedDevice(ListBox1.Text)
         SelectDevice(dev)
     End Sub
 
