@@ -21,7 +21,7 @@ Public Class Form44
     ''' Runs once when the form opens. It fills the working state from the startup folder, starts
     ''' the one-second refresh timer, lists the bin subfolders and loads jz from Form39.
     ''' </summary>
-    Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form44_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Turns off the cross-thread check, so controls can be touched from thread-pool work such
         ' as the preview job queued in 添加模板 without raising an exception.
         CheckForIllegalCrossThreadCalls = False
@@ -52,8 +52,8 @@ Public Class Form44
     ''' <summary>
     ''' Brings the tile list in line with the device list c and always reports True.
     ''' </summary>
-    Private Function Timer1_Tick2(ByVal c As String) As Boolean
-        若无身份(c)
+    Private Function 刷新磁贴(ByVal c As String) As Boolean
+        同步磁贴(c)
         Return True
     End Function
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
@@ -81,7 +81,7 @@ Public Class Form44
     ''' snapshots the tile names, drops or hides tiles that no longer appear, then adds or reveals a
     ''' tile for each line.
     ''' </summary>
-    Private Sub 若无身份(ByVal kbu As String)
+    Private Sub 同步磁贴(ByVal kbu As String)
         Dim sbmb As List(Of String)
         sbmb = New List(Of String)
         Dim obj As Control
@@ -144,7 +144,6 @@ Public Class Form44
     ''' 170×300 preview box.
     ''' </summary>
     Private Sub 添加模板(ByVal c As String, ByVal cc As String)
-        Dim c2 As String = c
         Dim lj_d As String = Form39.AB(Form39.TextBox1.Text) & "\" & c.Substring(c.IndexOf(" ") + 1)
         Dim J_bmd As String = ""
         If Form39.BB = 0 Then
@@ -197,9 +196,9 @@ Public Class Form44
         control_a.Tag = cc
         control_a.Visible = False
         AddHandler control_a.DoubleClick, AddressOf Tile_MouseClick
-        ' Gxa170X300 runs on a pool thread with the source bitmap, the 170×300 target and the
+        ' 绘制预览 runs on a pool thread with the source bitmap, the 170×300 target and the
         ' preview box, so building the tile does not wait for it.
-        Threading.ThreadPool.QueueUserWorkItem(Sub() Gxa170X300(BB, BBx, control_a))
+        Threading.ThreadPool.QueueUserWorkItem(Sub() 绘制预览(BB, BBx, control_a))
     End Sub
     ''' <summary>
     ''' Recurses depth-first and deletes folders with no files and no subfolders. A folder whose
@@ -207,7 +206,7 @@ Public Class Form44
     ''' </summary>
     Private Sub DeleteEmptyFolders(ByVal J As String)
         For Each tx As String In Directory.GetDirectories(J)
-            If IsEmptyFolder(tx) = True Then
+            If IsEmptyFolder(tx) Then
                 Directory.Delete(tx, True)
             Else
                 DeleteEmptyFolders(tx)
@@ -215,11 +214,7 @@ Public Class Form44
         Next
     End Sub
     Private Function IsEmptyFolder(ByVal G As String) As Boolean
-        If Directory.GetFiles(G).Length = 0 AndAlso Directory.GetDirectories(G).Length = 0 Then
-            Return True
-        Else
-            Return False
-        End If
+        Return Directory.GetFiles(G).Length = 0 AndAlso Directory.GetDirectories(G).Length = 0
     End Function
     ''' <summary>
     ''' Any button other than the left one closes previews in two passes. The first hides open
@@ -280,21 +275,20 @@ Public Class Form44
     Private Sub Tile_DoubleClick(c As Object, e As EventArgs)
         '双击事件处理
         Dim dt As MetroFramework.Controls.MetroTile = c
-        Dim dt_c As Control
         ' In a FlowLayoutPanel the order of the Controls sets the layout order. BringToFront moves
         ' a tile whose preview is open to the first position in the top-down flow, and SendToBack
         ' moves a closed one to the end.
-        If dt.Controls(0).Visible = False Then : dt_c = dt : dt_c.Controls(0).Visible = True : dt_c.Refresh() : dt_c.BringToFront()
-        Else : dt_c = dt : dt_c.Controls(0).Visible = False : dt_c.Refresh() : dt_c.SendToBack()
+        If dt.Controls(0).Visible = False Then : dt.Controls(0).Visible = True : dt.Refresh() : dt.BringToFront()
+        Else : dt.Controls(0).Visible = False : dt.Refresh() : dt.SendToBack()
         End If
     End Sub
-    Private Sub Form5_FormClosing(c As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub Form44_FormClosing(c As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
     End Sub
     ''' <summary>
     ''' Shows the devices in c, one a line, as tiles.
     ''' </summary>
     Private Sub 显示设备(ByVal c As String)
-        若无身份(c)
+        同步磁贴(c)
     End Sub
     ''' <summary>
     ''' Loads the image from the file's bytes, so the file is not held open.
@@ -305,7 +299,7 @@ Public Class Form44
     ''' <summary>
     ''' Draws BB scaled into the 170×300 bitmap BBx and shows it in the preview box.
     ''' </summary>
-    Private Sub Gxa170X300(ByVal BB As Bitmap, ByVal BBx As Bitmap, ByVal box As PictureBox)
+    Private Sub 绘制预览(ByVal BB As Bitmap, ByVal BBx As Bitmap, ByVal box As PictureBox)
         Using g As Graphics = Graphics.FromImage(BBx)
             g.DrawImage(BB, 0, 0, BBx.Width, BBx.Height)
         End Using
