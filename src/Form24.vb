@@ -1,12 +1,12 @@
 ''' <summary>
 ''' Borderless screen window: a mouse-down anywhere starts a system move, Button1 re-applies the
-''' maximized state, and double-clicks alternate between maximized and minimized, with dragState
-''' remembering which came last.
+''' maximized state, and double-clicks alternate between maximized and minimized, and the
+''' maximized field remembers which came last.
 ''' </summary>
 Public Class Form24
 
 
-    Dim dragState As Boolean
+    Dim maximized As Boolean
     Public Declare Function ReleaseCapture Lib "user32.dll" Alias "ReleaseCapture" () As Boolean
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessage" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Boolean
     Public Const WM_SYSCOMMAND As Integer = &H112
@@ -21,18 +21,17 @@ Public Class Form24
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' WindowState 1 is Minimized and 2 is Maximized.
-        Me.WindowState = 1
-        Me.WindowState = 2
+        Me.WindowState = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub Form24_DoubleClick(sender As Object, e As EventArgs) Handles MyBase.MouseDoubleClick
-        If dragState = False Then
-            Me.WindowState = 2
-            dragState = True
+        If Not maximized Then
+            Me.WindowState = FormWindowState.Maximized
+            maximized = True
         Else
-            Me.WindowState = 1
-            dragState = False
+            Me.WindowState = FormWindowState.Minimized
+            maximized = False
         End If
     End Sub
 End Class

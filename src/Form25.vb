@@ -8,9 +8,8 @@ Public Class Form25
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' 1 is Minimized and 2 is Maximized.
-        Me.WindowState = 1
-        Me.WindowState = 2
+        Me.WindowState = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub Form25_Load(sender As Object, e As EventArgs)

@@ -1,10 +1,10 @@
 ''' <summary>
 ''' Large borderless screen window that the user drags by its body: mouse-down hands off to the
 ''' system move command, Button1 steps through minimized to maximized, and double-clicks flip
-''' between maximized and minimized via dragState.
+''' between maximized and minimized, as the maximized field records.
 ''' </summary>
 Public Class Form26
-    Dim dragState As Boolean
+    Dim maximized As Boolean
     Public Declare Function ReleaseCapture Lib "user32.dll" Alias "ReleaseCapture" () As Boolean
     Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessage" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Boolean
     Public Const WM_SYSCOMMAND As Integer = &H112
@@ -18,18 +18,18 @@ Public Class Form26
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Me.WindowState = 1
-        Me.WindowState = 2
+        Me.WindowState = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Maximized
     End Sub
 
     Private Sub Form26_DoubleClick(sender As Object, e As EventArgs) Handles MyBase.MouseDoubleClick
-        ' dragState starts False, so the first double-click maximizes.
-        If dragState = False Then
-            Me.WindowState = 2
-            dragState = True
+        ' maximized starts False, so the first double-click maximizes.
+        If Not maximized Then
+            Me.WindowState = FormWindowState.Maximized
+            maximized = True
         Else
-            Me.WindowState = 1
-            dragState = False
+            Me.WindowState = FormWindowState.Minimized
+            maximized = False
         End If
     End Sub
 End Class
