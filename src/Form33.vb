@@ -20,11 +20,7 @@ Public Class Form33
 
     End Sub
 
-    ''' <summary>
-    ''' Handles Me.MouseDown, not the method's name, wires this up, so a press anywhere on Form33
-    ''' still starts the drag.
-    ''' </summary>
-    Private Sub Form3_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub Form33_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ReleaseCapture()
         ' SC_MOVE + HTCAPTION sums to &HF012, and after the capture is released Windows treats it
         ' as a title-bar drag and moves the window with the mouse.

@@ -45,7 +45,7 @@ Public Class Form38
     ''' The signature matches Process.OutputDataReceived, which is raised on a worker thread, so
     ''' writing to a control from here needs Invoke.
     ''' </summary>
-    Private Sub OutputDataHandler38(ByVal c As Object, ByVal e As DataReceivedEventArgs)
+    Private Sub OutputDataHandler(ByVal c As Object, ByVal e As DataReceivedEventArgs)
         '显示输出至文本域
 
     End Sub
