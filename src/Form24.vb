@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Borderless screen window: a mouse-down anywhere starts a system move, Button1 re-applies the
-''' maximized state, and double-clicks alternate between maximized and minimized, and the
-''' maximized field remembers which came last.
+''' maximized state, and double-clicks alternate between maximized and minimized; the maximized
+''' field remembers which came last.
 ''' </summary>
 Public Class Form24
 
